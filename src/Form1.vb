@@ -131,6 +131,7 @@ Public Class Form1
         e.Graphics.DrawString(strPrettyDate, FontDay, Brush, 50, 50) ' draw the string
 
         FontTime.Dispose()
+        FontDay.Dispose()
         Brush.Dispose()
     End Sub
     ''' <summary>

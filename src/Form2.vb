@@ -308,7 +308,6 @@ Public Class Form2
         PictureBox2.Image = Form3.PictureBox24.Image
     End Sub
     Private Sub PictureBox2_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox2.MouseUp
-        ButtonSoundPlay()
         PictureBox2.Image = Form3.PictureBox23.Image
     End Sub
     ''' <summary>
