@@ -222,8 +222,6 @@ Public Class Form2
     ''' </summary>
     Private Sub PictureBox13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox13.Click
         If (IO.File.Exists(Form5.TextBox4.Text) = True) Then
-            Dim appstring As String
-            appstring = GetApplicationDirectoryPath()
             AppPath = Form5.TextBox4.Text
             AppRequest()
         Else
